@@ -1,0 +1,4 @@
+Partial Public Class ConsolusMessageMaker
+    Inherits System.Windows.Forms.Form
+
+End Class
