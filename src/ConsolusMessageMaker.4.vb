@@ -418,31 +418,31 @@ Partial Public Class ConsolusMessageMaker
 
     End Sub
 
-    Private Sub MenuAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAnnuler.Click
+    Private Sub MenuAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAnnuler.Click, AnnulerToolStripMenuItem.Click
 
         RichTextBox1.Undo()
 
     End Sub
 
-    Private Sub MenuRestaurer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRestaurer.Click
+    Private Sub MenuRestaurer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRestaurer.Click, RestaurerToolStripMenuItem.Click
 
         RichTextBox1.Redo()
 
     End Sub
 
-    Private Sub MenuCouper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouper.Click
+    Private Sub MenuCouper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouper.Click, CouperToolStripMenuItem.Click
 
         RichTextBox1.Cut()
 
     End Sub
 
-    Private Sub MenuCopier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCopier.Click
+    Private Sub MenuCopier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCopier.Click, CopierToolStripMenuItem.Click
 
         RichTextBox1.Copy()
 
     End Sub
 
-    Private Sub MenuColler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuColler.Click
+    Private Sub MenuColler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuColler.Click, CollerToolStripMenuItem.Click
 
         ' After the paste, the Rtf is rewritten to drop empty paragraphs that exactly match these
         ' control sequences. Reassigning Rtf reloads the whole document.
@@ -454,13 +454,13 @@ Partial Public Class ConsolusMessageMaker
 
     End Sub
 
-    Private Sub MenuSupprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSupprimer.Click
+    Private Sub MenuSupprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSupprimer.Click, SupprimerToolStripMenuItem.Click
 
         RichTextBox1.SelectedText = ""
 
     End Sub
 
-    Private Sub MenuSélectionnerTous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSélectionnerTous.Click
+    Private Sub MenuSélectionnerTous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSélectionnerTous.Click, SélectionnerTousToolStripMenuItem.Click
 
         RichTextBox1.SelectAll()
 
@@ -513,6 +513,278 @@ Partial Public Class ConsolusMessageMaker
         RichTextBox1.BackColor = Color.DarkRed
 
         KryptonGroup1.StateNormal.Back.Color1 = Color.DarkRed
+
+    End Sub
+
+    Private Sub MenuCouleurFondVertClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondVertClair.Click
+
+        RichTextBox1.BackColor = Color.Lime
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Lime
+
+    End Sub
+
+    Private Sub MenuCouleurFondVersFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondVersFoncé.Click
+
+        RichTextBox1.BackColor = Color.Green
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Green
+
+    End Sub
+
+    Private Sub MenuCouleurFondBleuClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondBleuClair.Click
+
+        RichTextBox1.BackColor = Color.Blue
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Blue
+
+    End Sub
+
+    Private Sub MenuCouleurFondBleuFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondBleuFoncé.Click
+
+        RichTextBox1.BackColor = Color.DarkBlue
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.DarkBlue
+
+    End Sub
+
+    Private Sub MenuCouleurFondGrisClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondGrisClair.Click
+
+        RichTextBox1.BackColor = Color.DarkGray
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.DarkGray
+
+    End Sub
+
+    Private Sub MenuCouleurFondGrisFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondGrisFoncé.Click
+
+        RichTextBox1.BackColor = Color.Gray
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Gray
+
+    End Sub
+
+    Private Sub MenuCouleurFondMagentaClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondMagentaClair.Click
+
+        RichTextBox1.BackColor = Color.Fuchsia
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Fuchsia
+
+    End Sub
+
+    Private Sub MenuCouleurFondMagentaFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondMagentaFoncé.Click
+
+        RichTextBox1.BackColor = Color.DarkMagenta
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.DarkMagenta
+
+    End Sub
+
+    Private Sub MenuCouleurFondCyanClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondCyanClair.Click
+
+        RichTextBox1.BackColor = Color.Aqua
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.Aqua
+
+    End Sub
+
+    Private Sub MenuCouleurFondCyanFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondCyanFoncé.Click
+
+        RichTextBox1.BackColor = Color.DarkCyan
+
+        KryptonGroup1.StateNormal.Back.Color1 = Color.DarkCyan
+
+    End Sub
+
+    Private Sub MenuCouleurTexteNoir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteNoir.Click
+
+        RichTextBox1.SelectionColor = Color.Black
+
+    End Sub
+
+    Private Sub MenuCouleurTexteBlanc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteBlanc.Click
+
+        RichTextBox1.SelectionColor = Color.White
+
+    End Sub
+
+    Private Sub MenuCouleurTexteJaune_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteJaune.Click
+
+        RichTextBox1.SelectionColor = Color.Yellow
+
+    End Sub
+
+    Private Sub MenuCouleurTexteJauneVert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteJauneVert.Click
+
+        RichTextBox1.SelectionColor = Color.Olive
+
+    End Sub
+
+    Private Sub MenuCouleurTexteRougeClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteRougeClair.Click
+
+        RichTextBox1.SelectionColor = Color.Red
+
+    End Sub
+
+    Private Sub MenuCouleurTexteRougeFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteRougeFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.DarkRed
+
+    End Sub
+
+    Private Sub MenuCouleurTexteVertClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteVertClair.Click
+
+        RichTextBox1.SelectionColor = Color.Lime
+
+    End Sub
+
+    Private Sub MenuCouleurTexteVertFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteVertFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.Green
+
+    End Sub
+
+    Private Sub MenuCouleurTexteBleuClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteBleuClair.Click
+
+        RichTextBox1.SelectionColor = Color.Blue
+
+    End Sub
+
+    Private Sub MenuCouleurTexteBleuFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteBleuFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.DarkBlue
+
+    End Sub
+
+    Private Sub MenuCouleurTexteGrisClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteGrisClair.Click
+
+        RichTextBox1.SelectionColor = Color.DarkGray
+
+    End Sub
+
+    Private Sub MenuCouleurTexteGrisFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteGrisFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.Gray
+
+    End Sub
+
+    Private Sub MenuCouleurTexteMagentaClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteMagentaClair.Click
+
+        RichTextBox1.SelectionColor = Color.Fuchsia
+
+    End Sub
+
+    Private Sub MenuCouleurTexteMagentaFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteMagentaFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.DarkMagenta
+
+    End Sub
+
+    Private Sub MenuCouleurTexteCyanClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteCyanClair.Click
+
+        RichTextBox1.SelectionColor = Color.Aqua
+
+    End Sub
+
+    Private Sub MenuCouleurTexteCyanFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurTexteCyanFoncé.Click
+
+        RichTextBox1.SelectionColor = Color.DarkCyan
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteNoir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteNoir.Click
+
+        RichTextBox1.SelectionBackColor = Color.Black
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteBlanc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteBlanc.Click
+
+        RichTextBox1.SelectionBackColor = Color.White
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteJaune_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteJaune.Click
+
+        RichTextBox1.SelectionBackColor = Color.Yellow
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteJauneVert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteJauneVert.Click
+
+        RichTextBox1.SelectionBackColor = Color.Olive
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteRougeClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteRougeClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.Red
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteRougeFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteRougeFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.DarkRed
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteVertClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteVertClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.Lime
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteVersFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteVersFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.Green
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteBleuClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteBleuClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.Blue
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteBleuFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteBleuFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.DarkBlue
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteGrisClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteGrisClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.DarkGray
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteGrisFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteGrisFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.Gray
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteMagentaClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteMagentaClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.Fuchsia
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteMagentaFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteMagentaFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.DarkMagenta
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteCyanClair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteCyanClair.Click
+
+        RichTextBox1.SelectionBackColor = Color.Aqua
+
+    End Sub
+
+    Private Sub MenuCouleurFondTexteCyanFoncé_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCouleurFondTexteCyanFoncé.Click
+
+        RichTextBox1.SelectionBackColor = Color.DarkCyan
 
     End Sub
 
