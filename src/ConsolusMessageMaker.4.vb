@@ -788,4 +788,112 @@ Partial Public Class ConsolusMessageMaker
 
     End Sub
 
+    Private Sub NouveauToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NouveauToolStripMenuItem.Click
+
+        RichTextBox1.Clear()
+
+        FichierEnregistrement = ""
+
+        FichierEnregistrementExtention = ""
+
+    End Sub
+
+    Private Sub OuvrirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuvrirToolStripMenuItem.Click
+
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+
+            FichierEnregistrement = OpenFileDialog.FileName
+
+            FichierEnregistrementExtention = IO.Path.GetExtension(FichierEnregistrement).ToLower()
+
+            ' Only an .rtf file is read as rich text; any other file is read as plain text.
+            If FichierEnregistrementExtention = ".rtf" Then
+
+                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
+
+            Else
+
+                RichTextBox1.LoadFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
+
+            End If
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes the editor to FichierEnregistrement: plain text for a .txt file, RTF otherwise.
+    ''' </summary>
+    Private Sub EnregistrerFichier()
+
+        If FichierEnregistrementExtention = ".txt" Then
+
+            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.PlainText)
+
+        Else
+
+            RichTextBox1.SaveFile(FichierEnregistrement, RichTextBoxStreamType.RichText)
+
+        End If
+
+    End Sub
+
+    Private Sub EnregistrerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerToolStripMenuItem.Click
+
+        ' While no file is chosen, Enregistrer asks for one as Enregistrer Sous does.
+        If FichierEnregistrement = "" Then
+
+            EnregistrerSousToolStripMenuItem_Click(sender, e)
+
+        Else
+
+            EnregistrerFichier()
+
+        End If
+
+    End Sub
+
+    Private Sub EnregistrerSousToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnregistrerSousToolStripMenuItem.Click
+
+        If SaveFileDialog.ShowDialog() = DialogResult.OK Then
+
+            FichierEnregistrement = SaveFileDialog.FileName
+
+            FichierEnregistrementExtention = IO.Path.GetExtension(FichierEnregistrement).ToLower()
+
+            EnregistrerFichier()
+
+        End If
+
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
+
+        ' FormClosing asks for confirmation, as it does for BoutonQuitter.
+        Me.Close()
+
+    End Sub
+
+    Private Sub PréfférencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PréfférencesToolStripMenuItem.Click
+
+        Préférences.ShowDialog()
+
+    End Sub
+
+    Private Sub AideToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AideToolStripMenuItem1.Click
+
+        MessageBox.Show("Tapez votre message dans l'éditeur." & vbCrLf & _
+                        "Colorez-le avec le clic droit, menu Couleurs." & vbCrLf & _
+                        "Aperçus l'affiche dans la console." & vbCrLf & _
+                        "Valider copie dans le presse papier le code Visual Basic qui l'écrit.", "Aide", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+    End Sub
+
+    Private Sub AProposToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AProposToolStripMenuItem.Click
+
+        ' The window title holds the program's name and version.
+        MessageBox.Show(Me.Text, "A propos...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+    End Sub
+
 End Class
