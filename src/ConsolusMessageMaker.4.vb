@@ -93,9 +93,9 @@ Partial Public Class ConsolusMessageMaker
         ElseIf RichTextBox1.SelectionColor = Color.DarkBlue Then
             Console.ForegroundColor = ConsoleColor.DarkBlue : Code &= "Console.ForegroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.DarkGray Then
-            Console.ForegroundColor = ConsoleColor.Gray : Code &= "Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf
+            Console.ForegroundColor = ConsoleColor.Gray : Code &= "Console.ForegroundColor = ConsoleColor.Gray" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.Gray Then
-            Console.ForegroundColor = ConsoleColor.DarkGray : Code &= "Console.ForegroundColor = ConsoleColor.Gray" & vbCrLf
+            Console.ForegroundColor = ConsoleColor.DarkGray : Code &= "Console.ForegroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.Fuchsia Then
             Console.ForegroundColor = ConsoleColor.Magenta : Code &= "Console.ForegroundColor = ConsoleColor.Magenta" & vbCrLf
         ElseIf RichTextBox1.SelectionColor = Color.DarkMagenta Then
@@ -131,9 +131,9 @@ Partial Public Class ConsolusMessageMaker
         ElseIf RichTextBox1.SelectionBackColor = Color.DarkBlue Then
             Console.BackgroundColor = ConsoleColor.DarkBlue : Code &= "Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.DarkGray Then
-            Console.BackgroundColor = ConsoleColor.Gray : Code &= "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
+            Console.BackgroundColor = ConsoleColor.Gray : Code &= "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.Gray Then
-            Console.BackgroundColor = ConsoleColor.DarkGray : Code &= "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
+            Console.BackgroundColor = ConsoleColor.DarkGray : Code &= "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.Fuchsia Then
             Console.BackgroundColor = ConsoleColor.Magenta : Code &= "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf
         ElseIf RichTextBox1.SelectionBackColor = Color.DarkMagenta Then
@@ -198,7 +198,7 @@ Partial Public Class ConsolusMessageMaker
     ''' <summary>
     ''' Walks the text one character at a time and groups runs of identical fore and back color.
     ''' Each run is written to the console and also appended to Code as one Console.Write statement.
-    ''' Code is only appended to here, never emptied.
+    ''' Code is emptied first, so it holds the statements of the current text only.
     ''' </summary>
     Private Sub RetrenscriptionConsole()
 
@@ -210,6 +210,8 @@ Partial Public Class ConsolusMessageMaker
 
         Dim CouleurCaractère As Color
         Dim CouleurFondCaractère As Color
+
+        Code = ""
 
         OuvrirConsole()
 
@@ -235,60 +237,46 @@ Partial Public Class ConsolusMessageMaker
 
             Texte = RichTextBox1.SelectedText
 
-            ' The last character always flushes the final run, whatever its color, after appending
-            ' itself. The console colors for that run come from the selection at i.
-            If i < RichTextBox1.Text.Length - 1 Then
+            ' An empty segment means this is the first character, so its colors become the
+            ' current run's colors and nothing is flushed.
+            If SégmentTexte > "" Then
 
-                ' An empty segment means this is the first character, so its colors become the
-                ' current run's colors and nothing is flushed.
-                If SégmentTexte > "" Then
-
-                    ' A change in either color ends the current run. The new colors are stored
-                    ' first so that later characters are compared against them.
-                    If RichTextBox1.SelectionColor <> CouleurCaractère Or RichTextBox1.SelectionBackColor <> CouleurFondCaractère Then
-
-                        CouleurCaractère = RichTextBox1.SelectionColor
-
-                        CouleurFondCaractère = RichTextBox1.SelectionBackColor
-
-                        ' CouleurTexteConsole reads the selection's colors, so the selection is
-                        ' moved back onto the last character of the finished run before the colors
-                        ' are mapped.
-                        RichTextBox1.Select(i - 1, 1)
-
-                        CouleurTexteConsole()
-
-                        Console.Write(SégmentTexte)
-
-                        ' Quotes are doubled for a VB string literal. Each line feed becomes a
-                        ' concatenation, for example a"b followed by LF becomes "a""b" & vbLf &
-                        ' "".
-                        SégmentTexte = SégmentTexte.Replace("""", """""")
-                        SégmentTexte = SégmentTexte.Replace(vbLf, """ & vbLf & """)
-                        Code &= "Console.Write(""" & SégmentTexte & """)"
-
-                        Code &= Environment.NewLine & vbCrLf
-
-                        SégmentTexte = ""
-
-                        ' The character that caused the color change starts the new run.
-                        SégmentTexte &= Texte
-
-                        ' The selection is put back on i so the next iteration reads from the
-                        ' right place.
-                        RichTextBox1.Select(i, 1)
-
-                    Else
-
-                        SégmentTexte &= Texte
-
-                    End If
-
-                Else
-
+                ' A change in either color ends the current run. The new colors are stored
+                ' first so that later characters are compared against them.
+                If RichTextBox1.SelectionColor <> CouleurCaractère Or RichTextBox1.SelectionBackColor <> CouleurFondCaractère Then
 
                     CouleurCaractère = RichTextBox1.SelectionColor
+
                     CouleurFondCaractère = RichTextBox1.SelectionBackColor
+
+                    ' CouleurTexteConsole reads the selection's colors, so the selection is
+                    ' moved back onto the last character of the finished run before the colors
+                    ' are mapped.
+                    RichTextBox1.Select(i - 1, 1)
+
+                    CouleurTexteConsole()
+
+                    Console.Write(SégmentTexte)
+
+                    ' Quotes are doubled for a VB string literal. Each line feed becomes a
+                    ' concatenation, for example a"b followed by LF becomes "a""b" & vbLf &
+                    ' "".
+                    SégmentTexte = SégmentTexte.Replace("""", """""")
+                    SégmentTexte = SégmentTexte.Replace(vbLf, """ & vbLf & """)
+                    Code &= "Console.Write(""" & SégmentTexte & """)"
+
+                    Code &= Environment.NewLine & vbCrLf
+
+                    SégmentTexte = ""
+
+                    ' The character that caused the color change starts the new run.
+                    SégmentTexte &= Texte
+
+                    ' The selection is put back on i so the next iteration reads from the
+                    ' right place.
+                    RichTextBox1.Select(i, 1)
+
+                Else
 
                     SégmentTexte &= Texte
 
@@ -296,7 +284,17 @@ Partial Public Class ConsolusMessageMaker
 
             Else
 
+
+                CouleurCaractère = RichTextBox1.SelectionColor
+                CouleurFondCaractère = RichTextBox1.SelectionBackColor
+
                 SégmentTexte &= Texte
+
+            End If
+
+            ' The last character, which has just joined or started the final run, flushes that run.
+            ' The console colors for it come from the selection at i, which lies in that run.
+            If i = RichTextBox1.Text.Length - 1 Then
 
                 CouleurTexteConsole()
 
