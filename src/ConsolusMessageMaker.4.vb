@@ -3,9 +3,8 @@ Partial Public Class ConsolusMessageMaker
 
     Public Sub ChargerPageDémarrage()
 
-        ' The path is relative, so the file is looked up in the current working directory rather
-        ' than next to the executable.
-        RichTextBox1.LoadFile("Page de démarrage.rtf")
+        ' The file is looked up next to the executable, whatever the working directory.
+        RichTextBox1.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Page de démarrage.rtf"))
 
     End Sub
 
@@ -178,9 +177,9 @@ Partial Public Class ConsolusMessageMaker
         ElseIf RichTextBox1.BackColor = Color.DarkBlue Then
             Console.BackgroundColor = ConsoleColor.DarkBlue : Code &= "Console.BackgroundColor = ConsoleColor.DarkBlue" & vbCrLf
         ElseIf RichTextBox1.BackColor = Color.DarkGray Then
-            Console.BackgroundColor = ConsoleColor.DarkGray : Code &= "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
-        ElseIf RichTextBox1.BackColor = Color.Gray Then
             Console.BackgroundColor = ConsoleColor.Gray : Code &= "Console.BackgroundColor = ConsoleColor.Gray" & vbCrLf
+        ElseIf RichTextBox1.BackColor = Color.Gray Then
+            Console.BackgroundColor = ConsoleColor.DarkGray : Code &= "Console.BackgroundColor = ConsoleColor.DarkGray" & vbCrLf
         ElseIf RichTextBox1.BackColor = Color.Fuchsia Then
             Console.BackgroundColor = ConsoleColor.Magenta : Code &= "Console.BackgroundColor = ConsoleColor.Magenta" & vbCrLf
         ElseIf RichTextBox1.BackColor = Color.DarkMagenta Then
@@ -382,8 +381,16 @@ Partial Public Class ConsolusMessageMaker
     Private Sub BoutonValider_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonValider.Click
 
         ' RetrenscriptionConsole opens a console itself if none is open, so this always shows the
-        ' preview as well.
+        ' preview as well. The caret is saved and restored as in the Aperçus handlers.
+        PositionCurseurEditeur = RichTextBox1.SelectionStart
+
         RetrenscriptionConsole()
+
+        If PositionCurseurEditeur > -1 Then
+
+            RichTextBox1.Select(PositionCurseurEditeur, 0)
+
+        End If
 
         ' Code holds at least the Console.Clear line at this point, so SetText never receives an
         ' empty string, which it rejects.

@@ -4,27 +4,24 @@
 ''' </summary>
 Public Class ColourTests
 
-    ''' <summary>
-    ''' Each menu name, its colour, the console colour of the text and highlight, and that of the
-    ''' editor's background (CouleurFondConsole maps the two greys the other way round).
-    ''' </summary>
-    Private Shared ReadOnly Colours As (Name As String, Colour As Color, Text As String, Background As String)() = {
-        ("Noir", Color.Black, "Black", "Black"),
-        ("Blanc", Color.White, "White", "White"),
-        ("Jaune", Color.Yellow, "Yellow", "Yellow"),
-        ("JauneVert", Color.Olive, "DarkYellow", "DarkYellow"),
-        ("RougeClair", Color.Red, "Red", "Red"),
-        ("RougeFoncé", Color.DarkRed, "DarkRed", "DarkRed"),
-        ("VertClair", Color.Lime, "Green", "Green"),
-        ("VertFoncé", Color.Green, "DarkGreen", "DarkGreen"),
-        ("BleuClair", Color.Blue, "Blue", "Blue"),
-        ("BleuFoncé", Color.DarkBlue, "DarkBlue", "DarkBlue"),
-        ("GrisClair", Color.DarkGray, "Gray", "DarkGray"),
-        ("GrisFoncé", Color.Gray, "DarkGray", "Gray"),
-        ("MagentaClair", Color.Fuchsia, "Magenta", "Magenta"),
-        ("MagentaFoncé", Color.DarkMagenta, "DarkMagenta", "DarkMagenta"),
-        ("CyanClair", Color.Aqua, "Cyan", "Cyan"),
-        ("CyanFoncé", Color.DarkCyan, "DarkCyan", "DarkCyan")}
+    ''' <summary>Each menu name, its colour and the nearest console colour.</summary>
+    Private Shared ReadOnly Colours As (Name As String, Colour As Color, Console As String)() = {
+        ("Noir", Color.Black, "Black"),
+        ("Blanc", Color.White, "White"),
+        ("Jaune", Color.Yellow, "Yellow"),
+        ("JauneVert", Color.Olive, "DarkYellow"),
+        ("RougeClair", Color.Red, "Red"),
+        ("RougeFoncé", Color.DarkRed, "DarkRed"),
+        ("VertClair", Color.Lime, "Green"),
+        ("VertFoncé", Color.Green, "DarkGreen"),
+        ("BleuClair", Color.Blue, "Blue"),
+        ("BleuFoncé", Color.DarkBlue, "DarkBlue"),
+        ("GrisClair", Color.DarkGray, "Gray"),
+        ("GrisFoncé", Color.Gray, "DarkGray"),
+        ("MagentaClair", Color.Fuchsia, "Magenta"),
+        ("MagentaFoncé", Color.DarkMagenta, "DarkMagenta"),
+        ("CyanClair", Color.Aqua, "Cyan"),
+        ("CyanFoncé", Color.DarkCyan, "DarkCyan")}
 
     ''' <summary>The right-click menu's item named prefix and the colour's name, as the designer spells it.</summary>
     Private Shared Function Item(ByVal form As ConsolusMessageMaker, ByVal prefix As String, ByVal name As String) As ToolStripMenuItem
@@ -49,7 +46,7 @@ Public Class ColourTests
 
                 Assert.Equal(c.Colour, form.RichTextBox1.BackColor)
                 Assert.Equal(c.Colour, form.KryptonGroup1.StateNormal.Back.Color1)
-                Assert.StartsWith("Console.BackgroundColor = ConsoleColor." & c.Background & vbCrLf & "Console.Clear()", Validate(form))
+                Assert.StartsWith("Console.BackgroundColor = ConsoleColor." & c.Console & vbCrLf & "Console.Clear()", Validate(form))
             Next
         End Using
     End Sub
@@ -63,7 +60,7 @@ Public Class ColourTests
                 Item(form, "MenuCouleurTexte", c.Name).PerformClick()
 
                 Assert.Equal(c.Colour, form.RichTextBox1.SelectionColor)
-                Assert.Contains("Console.ForegroundColor = ConsoleColor." & c.Text & vbCrLf, Validate(form))
+                Assert.Contains("Console.ForegroundColor = ConsoleColor." & c.Console & vbCrLf, Validate(form))
             Next
         End Using
     End Sub
@@ -77,7 +74,7 @@ Public Class ColourTests
                 Item(form, "MenuCouleurFondTexte", c.Name).PerformClick()
 
                 Assert.Equal(c.Colour, form.RichTextBox1.SelectionBackColor)
-                Assert.Contains("Console.BackgroundColor = ConsoleColor." & c.Text & vbCrLf & "Console.Write(", Validate(form))
+                Assert.Contains("Console.BackgroundColor = ConsoleColor." & c.Console & vbCrLf & "Console.Write(", Validate(form))
             Next
         End Using
     End Sub

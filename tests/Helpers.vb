@@ -4,7 +4,6 @@ Friend Module Helpers
 
     ''' <summary>The main form as the program creates it, shown from the folder that holds the start page.</summary>
     Public Function OpenMainForm() As ConsolusMessageMaker
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim form As New ConsolusMessageMaker()
         form.Show()
         Application.DoEvents()

@@ -90,6 +90,7 @@ Public Class JobTests
             form.RichTextBox1.SelectAll()
             form.MenuCouleurTexteVertClair.PerformClick()
             form.MenuCouleurFondTexteRougeFoncé.PerformClick()
+            form.RichTextBox1.Select(2, 0)
             Using box As New Answer("Information...", "OK")
                 form.BoutonValider.PerformClick()
 
@@ -102,6 +103,9 @@ Public Class JobTests
                          "Console.BackgroundColor = ConsoleColor.DarkRed" & vbCrLf &
                          "Console.Write(""Salut"")" & NL & NL & vbCrLf, Clipboard.GetText())
             Assert.Equal({"Salut"}, console.Writes)
+            ' The caret is put back where it was.
+            Assert.Equal(2, form.RichTextBox1.SelectionStart)
+            Assert.Equal(0, form.RichTextBox1.SelectionLength)
         End Using
     End Sub
 
