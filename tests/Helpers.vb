@@ -2,7 +2,7 @@
 
 Friend Module Helpers
 
-    ''' <summary>The main form as the program creates it, shown from the folder that holds the start page.</summary>
+    ''' <summary>The main form as the program creates it and shows it.</summary>
     Public Function OpenMainForm() As ConsolusMessageMaker
         Dim form As New ConsolusMessageMaker()
         form.Show()
