@@ -1,4 +1,0 @@
-Partial Public Class ConsolusMessageMaker
-    Inherits System.Windows.Forms.Form
-
-End Class
