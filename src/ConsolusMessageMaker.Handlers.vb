@@ -44,14 +44,14 @@ Partial Public Class ConsolusMessageMaker
 
     Private Sub ConsoleGraphique_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        Dim Reponse As Integer
+        Dim Reponse As DialogResult
 
         Reponse = MessageBox.Show("      Vous êtes sur de vouloir quitter le programme ?", "Avertissement", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
 
-        ' 6 is DialogResult.Yes. End stops the process at once and no further form events run.
+        ' End stops the process at once and no further form events run.
         ' Setting Cancel on any other answer keeps the form open, and that includes a close
         ' started by BoutonQuitter.
-        If Reponse = 6 Then
+        If Reponse = DialogResult.Yes Then
 
             End
 
