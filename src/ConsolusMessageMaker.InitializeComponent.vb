@@ -1,5 +1,3 @@
-Imports ComponentFactory.Krypton.Toolkit
-
 Partial Public Class ConsolusMessageMaker
     Inherits System.Windows.Forms.Form
 
